@@ -1139,3 +1139,46 @@ Public Class Velvodor_devDataSet
         End Property
     End Class
 End Class
+
+Namespace Velvodor_devDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and command used to retrieve data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class lkMarketTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overridable Overloads Function Fill(ByVal dataTable As Velvodor_devDataSet.lkMarketDataTable) As Integer
+            Using connection As New Global.System.Data.SqlClient.SqlConnection(Global.IDemo1.My.MySettings.Default.Velvodor_devConnectionString)
+                Using adapter As New Global.System.Data.SqlClient.SqlDataAdapter("SELECT MarketID, MarketName, ActiveMarket, DentalActiveDate, Tstamp FROM lkMarket", connection)
+                    If (Me.ClearBeforeFill = true) Then
+                        dataTable.Clear
+                    End If
+                    Return adapter.Fill(dataTable)
+                End Using
+            End Using
+        End Function
+    End Class
+End Namespace
