@@ -3,9 +3,8 @@ Imports System.Data.SqlClient
 Public Class Form1
 
   Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-    ' Sits outside the Try, so a fill failure here is not caught by the message box below.
-    Me.LkMarketTableAdapter.Fill(Me.Velvodor_devDataSet.lkMarket)
     Try
+      Me.LkMarketTableAdapter.Fill(Me.Velvodor_devDataSet.lkMarket)
       Using conn As New SqlConnection(My.Settings.Velvodor_devConnectionString)
         conn.Open()
 

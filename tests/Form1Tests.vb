@@ -19,8 +19,8 @@ Public Class Form1Tests
     form.Dispose()
   End Sub
 
-  ' Clicks Button1 and returns the text of each message box that it shows, closing them.
-  Private Function MessagesOfButton1() As List(Of String)
+  ' Runs the action and returns the text of each message box that it shows, closing them.
+  Private Function MessagesOf(ByVal action As Action) As List(Of String)
     Dim messages As New List(Of String)
     Using timer As New Timer With {.Interval = 100}
       AddHandler timer.Tick, Sub()
@@ -32,7 +32,7 @@ Public Class Form1Tests
                                Next
                              End Sub
       timer.Start()
-      form.Button1.PerformClick()
+      action()
     End Using
     Return messages
   End Function
@@ -65,6 +65,27 @@ Public Class Form1Tests
     Next
     Assert.Equal({7, 3}, {form.UltraCombo2.Value, form.UltraCombo3.Value})
     Assert.Equal({"Chicago", "Boston"}, {form.UltraCombo2.Text, form.UltraCombo3.Text})
+    ' The Delete key in the dropped-down list takes no market out of it.
+    form.UltraCombo2.GetType().GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.UltraCombo2, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+    Dim grid As DataGridView = form.OwnedForms.Single().Controls(0)
+    grid.GetType().GetMethod("ProcessDataGridViewKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New KeyEventArgs(Keys.Delete)})
+    Assert.Equal(6, grid.Rows.Count)
+  End Sub
+
+  <Fact>
+  Public Sub Job3_AFailureInTheTryShowsItsMessage()
+    Dim settings As IDemo1.My.MySettings = IDemo1.My.MySettings.Default
+    Dim unreachable As String = "Data Source=127.0.0.1,1;Connect Timeout=1"
+    Dim expected As String = Assert.ThrowsAny(Of SqlClient.SqlException)(Sub() Call New SqlClient.SqlConnection(unreachable).Open()).Message
+    settings("Velvodor_devConnectionString") = unreachable
+    Try
+      Using failing As New Form1
+        Assert.StartsWith(expected, Assert.Single(MessagesOf(Sub() failing.Show())))
+        Assert.True(failing.Visible)
+      End Using
+    Finally
+      settings.Reload()
+    End Try
   End Sub
 
   <Fact>
@@ -76,6 +97,8 @@ Public Class Form1Tests
     form.UltraNumericEditor2.Text = "2.5"
     form.UltraNumericEditor3.Text = "2"
     Assert.Equal(Of Object)({2.5, 2.5D, 2}, {form.UltraNumericEditor1.Value, form.UltraNumericEditor2.Value, form.UltraNumericEditor3.Value})
+    form.UltraNumericEditor3.Text = "3000000000"
+    Assert.Null(form.UltraNumericEditor3.Value)
     For Each editor As TextBox In {form.UltraNumericEditor1, form.UltraDateTimeEditor1}
       form.Button1.Focus()
       Application.DoEvents()
@@ -91,11 +114,11 @@ Public Class Form1Tests
   Public Sub Job5_Button1ClearsAndReportsWhatIsNotADate()
     For Each entered As String In {"", "not a date"}
       form.UltraDateTimeEditor1.Text = entered
-      Assert.Equal({"You have entered a NULL date."}, MessagesOfButton1())
+      Assert.Equal({"You have entered a NULL date."}, MessagesOf(AddressOf form.Button1.PerformClick))
       Assert.Null(form.UltraDateTimeEditor1.Value)
     Next
     form.UltraDateTimeEditor1.Value = #12/31/2009#
-    Assert.Empty(MessagesOfButton1())
+    Assert.Empty(MessagesOf(AddressOf form.Button1.PerformClick))
     Assert.Equal(#12/31/2009#, form.UltraDateTimeEditor1.Value)
   End Sub
 End Class

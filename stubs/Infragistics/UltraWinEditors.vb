@@ -38,7 +38,8 @@ Namespace Infragistics.Win.UltraWinEditors
     Public Property Value As Object
       Get
         Dim number As Decimal
-        If showsNull OrElse Not Decimal.TryParse(Text, NumberStyles.Any, CultureInfo.CurrentCulture, number) Then
+        If showsNull OrElse Not Decimal.TryParse(Text, NumberStyles.Any, CultureInfo.CurrentCulture, number) OrElse
+           (NumericType = NumericType.Integer AndAlso (Math.Round(number) > Integer.MaxValue OrElse Math.Round(number) < Integer.MinValue)) Then
           If Nullable Then Return Nothing
           number = 0
         End If

@@ -85,7 +85,7 @@ Namespace Infragistics.Win.UltraWinGrid
     ' order of their VisiblePosition; clicking a row chooses it.
     Private Sub ShowDropDown()
       Dim grid As New DataGridView With {.AutoGenerateColumns = False, .Dock = DockStyle.Fill, .ReadOnly = True,
-        .RowHeadersVisible = False, .AllowUserToAddRows = False, .MultiSelect = False,
+        .RowHeadersVisible = False, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .MultiSelect = False,
         .SelectionMode = DataGridViewSelectionMode.FullRowSelect}
       For Each column As UltraGridColumn In DisplayLayout.Bands(0).Columns.OrderBy(Function(c) c.Header.VisiblePosition)
         If Not column.Hidden Then
