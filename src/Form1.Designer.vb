@@ -53,7 +53,7 @@ Partial Class Form1
     Dim Appearance6 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
     Dim Appearance4 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
     Dim Appearance5 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
-    Dim Appearance1_2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+    Dim Appearance41 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
     Dim Appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
     Dim Appearance3 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
     Dim Appearance27 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
@@ -359,11 +359,11 @@ Partial Class Form1
     Me.UltraCombo2.DisplayLayout.Override.RowSelectorWidth = 10
     Me.UltraCombo2.DisplayLayout.Override.RowSpacingAfter = 3
     Me.UltraCombo2.DisplayLayout.Override.RowSpacingBefore = 3
-    Appearance1_2.BackColor = System.Drawing.Color.Navy
-    Appearance1_2.BackGradientStyle = Infragistics.Win.GradientStyle.None
-    Appearance1_2.BackHatchStyle = Infragistics.Win.BackHatchStyle.None
-    Appearance1_2.ForeColor = System.Drawing.Color.White
-    Me.UltraCombo2.DisplayLayout.Override.SelectedRowAppearance = Appearance1_2
+    Appearance41.BackColor = System.Drawing.Color.Navy
+    Appearance41.BackGradientStyle = Infragistics.Win.GradientStyle.None
+    Appearance41.BackHatchStyle = Infragistics.Win.BackHatchStyle.None
+    Appearance41.ForeColor = System.Drawing.Color.White
+    Me.UltraCombo2.DisplayLayout.Override.SelectedRowAppearance = Appearance41
     Me.UltraCombo2.DisplayLayout.Override.SelectTypeCell = Infragistics.Win.UltraWinGrid.SelectType.None
     Me.UltraCombo2.DisplayLayout.Override.SelectTypeCol = Infragistics.Win.UltraWinGrid.SelectType.None
     Me.UltraCombo2.DisplayLayout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
