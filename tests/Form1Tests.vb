@@ -1,4 +1,4 @@
-' One test for each job of ../shared/JOBS.md, through Form1 as the program shows it, against the
+' One test for each job of the program, through Form1 as the program shows it, against the
 ' SQL Server stand-in (started by tests/run.sh) and the Infragistics stand-in.
 Imports System.Reflection
 Imports Xunit
@@ -38,7 +38,7 @@ Public Class Form1Tests
   End Function
 
   <Fact>
-  Public Sub Job1_Form1OpensWithItsControls()
+  Public Sub Form1OpensWithItsControls()
     Assert.True(form.Visible)
     Assert.Equal({"Button1", "UltraCombo3", "UltraCombo2", "UltraCombo1", "UltraDateTimeEditor1", "UltraCurrencyEditor1",
                   "UltraNumericEditor3", "UltraNumericEditor2", "UltraNumericEditor1", "UltraCheckEditor1"},
@@ -47,7 +47,7 @@ Public Class Form1Tests
   End Sub
 
   <Fact>
-  Public Sub Job2_UltraCombo1ListsTheMarketsOfTheTypedDataSet()
+  Public Sub UltraCombo1ListsTheMarketsOfTheTypedDataSet()
     Assert.Equal(6, form.Velvodor_devDataSet.lkMarket.Count)
     Assert.Equal(28, form.UltraCombo1.Value)
     Assert.Equal("El Paso", form.UltraCombo1.Text)
@@ -57,7 +57,7 @@ Public Class Form1Tests
   End Sub
 
   <Fact>
-  Public Sub Job3_UltraCombo2And3ListTheMarketsOfTheDirectQuery()
+  Public Sub UltraCombo2And3ListTheMarketsOfTheDirectQuery()
     For Each combo As Infragistics.Win.UltraWinGrid.UltraCombo In {form.UltraCombo2, form.UltraCombo3}
       Dim columns As List(Of Infragistics.Win.UltraWinGrid.UltraGridColumn) = combo.DisplayLayout.Bands(0).Columns
       Assert.Equal({"ID", "Name", "Active?", "Dental Active Date"}, columns.Select(Function(c) c.Header.Caption))
@@ -73,7 +73,7 @@ Public Class Form1Tests
   End Sub
 
   <Fact>
-  Public Sub Job3_AFailureInTheTryShowsItsMessage()
+  Public Sub AFailureInLoadShowsItsMessage()
     Dim settings As IDemo1.My.MySettings = IDemo1.My.MySettings.Default
     Dim unreachable As String = "Data Source=127.0.0.1,1;Connect Timeout=1"
     Dim expected As String = Assert.ThrowsAny(Of SqlClient.SqlException)(Sub() Call New SqlClient.SqlConnection(unreachable).Open()).Message
@@ -89,7 +89,7 @@ Public Class Form1Tests
   End Sub
 
   <Fact>
-  Public Sub Job4_EditorsHoldTheirValuesAndEnteringSelectsAll()
+  Public Sub EditorsHoldTheirValuesAndEnteringSelectsAll()
     Assert.Equal(CheckState.Indeterminate, form.UltraCheckEditor1.CheckState)
     Assert.Equal("0", form.UltraNumericEditor1.Text)
     Assert.Null(form.UltraNumericEditor1.Value)
@@ -111,7 +111,7 @@ Public Class Form1Tests
   End Sub
 
   <Fact>
-  Public Sub Job5_Button1ClearsAndReportsWhatIsNotADate()
+  Public Sub Button1ClearsAndReportsWhatIsNotADate()
     For Each entered As String In {"", "not a date"}
       form.UltraDateTimeEditor1.Text = entered
       Assert.Equal({"You have entered a NULL date."}, MessagesOf(AddressOf form.Button1.PerformClick))
